@@ -1,0 +1,378 @@
+Imports System.Drawing.Printing
+
+''' <summary>
+''' Print dialog form. It lists the installed printers and prints or previews up to three pages
+''' filled from the clsPrint fields.
+''' </summary>
+Public Class frmPrint
+
+    Private WithEvents PrintDoc As New PrintDocument
+    ''' <summary>
+    ''' Page counter for the running job. It is 0 between jobs, and PrintPage raises it before
+    ''' choosing what to draw.
+    ''' </summary>
+    Private iCurrPage As Integer
+    ''' <summary>
+    ''' Index of the printer that PrintDoc reported at load, which is the system default. It stays 0
+    ''' if no name matches.
+    ''' </summary>
+    Private j As Integer 'Laufvariable außerhalb der Schleife
+
+    Private Sub frmPrint_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Dim str As String, i As Integer
+
+        'Auf Computerdrucker prüfen
+
+        For Each str In System.Drawing.Printing.PrinterSettings.InstalledPrinters
+
+            Me.cboStandarddrucker.Items.Add(str)
+
+            ' The combo starts empty, so i is the index of the item just added.
+            If CStr(cboStandarddrucker.Items(i)) = PrintDoc.PrinterSettings.PrinterName Then
+                j = i
+            End If
+
+            i = i + 1
+
+        Next
+
+        If cboStandarddrucker.Items.Count > 0 Then
+            ' This fires SelectedIndexChanged, which sets PrintDoc's printer and the group label,
+            ' so j must already be set here.
+            cboStandarddrucker.SelectedIndex = j
+        Else
+            MessageBox.Show("Es ist kein Drucker installiert!", "Abbruch", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ' Execution continues past Close through the remaining lines of Load.
+            Me.Close()
+        End If
+
+
+        PrintDoc.DocumentName = "document"
+
+        ' PrintPage is attached here and not by Handles, so it is added once per form instance.
+        AddHandler PrintDoc.PrintPage, AddressOf PrintDoc_PrintPage
+
+
+        iCurrPage = 0
+
+    End Sub
+
+    'Prints the documents
+    Private Sub PrintDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim m_TitleFont14 = New Font("Arial", 22, FontStyle.Bold Or FontStyle.Bold)
+        Dim m_Font12 = New Font("Arial", 12, FontStyle.Underline)
+        Dim m_FixedFont11 = New Font("Courier New", 12)
+        Dim m_Font9 = New Font("Arial", 9)
+
+        Dim Rec As Rectangle
+
+        iCurrPage += 1
+        Rec = e.MarginBounds
+
+
+        ' Any page past 3 draws nothing. Page 3 always ends the job.
+        Select Case iCurrPage
+
+            Case 1
+                '---------------------------------------------------------
+                'Druckbereich anzeigen
+
+                If ckbDruckbereich.Checked = True Then
+                    ' Coordinates are in hundredths of an inch, so this line sits at a fixed 2.7
+                    ' inches whatever the margins are.
+                    e.Graphics.DrawRectangle(Pens.Black, Rec)
+
+                    'Waagerechte Linie 1 
+                    e.Graphics.DrawLine(New Pen(Color.Black), CInt(e.MarginBounds.Left), 270, CInt(e.MarginBounds.Right), 270)
+
+                End If
+
+                '---------------------------------------------------------
+                'Bild1 einfügen
+
+                If ckbLogo.Checked = True Then
+                    Dim PT As New Point
+
+                    PT.X = 120
+                    PT.Y = 120
+
+                    ' The logo is drawn at its own size, 1.2 inches from the top and left.
+                    e.Graphics.DrawImage(PictureBox1.Image, PT)
+
+                End If
+                '---------------------------------------------------------
+                'Text anzeigen
+
+                'Titelanzeige
+                e.Graphics.DrawString(clsPrint.str0, m_TitleFont14, New SolidBrush(Color.Black), (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str0, m_TitleFont14).Width) * 0.5, 170)
+
+                ' Centered on the full page width, not the margins. For example, a page 850 wide
+                ' with text 250 wide gives x = 300.
+                e.Graphics.DrawString(clsPrint.str1, m_Font12, New SolidBrush(Color.Black), (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str1, m_Font12).Width) * 0.5, 300)
+
+                'Drucken Formel
+                e.Graphics.DrawString(clsPrint.str2, m_Font9, New SolidBrush(Color.Black), CInt(e.MarginBounds.Left) + 8, 350)
+
+                '---------------------------------------------------------
+                'Optionen
+
+                If ckbDateTime.Checked = True Then
+                    'Drucken Druckdatum
+
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                End If
+
+                If ckbSeitennummern.Checked = True Then
+
+                    'Drucken Seitennummer
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+
+                End If
+
+
+                '---------------------------------------------------------
+                'Bild2 einfügen 
+
+                If ckbLogoUnten.Checked = True Then
+                    Dim PT2 As New Point
+
+                    ' Offsets are measured from the page edges, not the margins.
+                    PT2.X = CInt(e.PageBounds.Width) - 140
+                    PT2.Y = CInt(e.PageBounds.Height) - 135
+
+                    e.Graphics.DrawImage(PictureBox2.Image, PT2)
+
+                End If
+
+
+                ' clsPrint decides whether page 2 follows.
+                e.HasMorePages = clsPrint.nextPage2
+
+            Case 2
+
+                '---------------------------------------------------------
+                'Druckbereich anzeigen
+
+                If ckbDruckbereich.Checked = True Then
+                    e.Graphics.DrawRectangle(Pens.Black, Rec)
+                End If
+
+                e.Graphics.DrawString(clsPrint.str3, m_Font9, New SolidBrush(Color.Black), CInt(e.MarginBounds.Left) + 8, 110)
+
+
+                '---------------------------------------------------------
+                'Optionen
+
+                If ckbDateTime.Checked = True Then
+                    'drucken druckdatum
+
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                End If
+
+                If ckbSeitennummern.Checked = True Then
+
+                    'drucken seitennummer
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+
+                End If
+
+
+                '---------------------------------------------------------
+                'Bild einfügen 
+
+                If ckbLogoUnten.Checked = True Then
+                    Dim PT As New Point
+
+                    ' Page 2 places the logo 150 from both page edges.
+                    PT.X = CInt(e.PageBounds.Width) - 150
+                    PT.Y = CInt(e.PageBounds.Height) - 150
+
+                    e.Graphics.DrawImage(PictureBox2.Image, PT)
+
+                End If
+
+                ' clsPrint decides whether page 3 follows.
+                e.HasMorePages = clsPrint.nextPage3
+
+            Case 3
+
+                '---------------------------------------------------------
+                'Druckbereich anzeigen
+
+                If ckbDruckbereich.Checked = True Then
+                    e.Graphics.DrawRectangle(Pens.Black, Rec)
+                End If
+
+                e.Graphics.DrawString(clsPrint.str4, m_Font9, New SolidBrush(Color.Black), CInt(e.MarginBounds.Left) + 8, 110)
+
+
+                '---------------------------------------------------------
+                'Optionen
+
+                If ckbDateTime.Checked = True Then
+                    'drucken druckdatum
+
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                End If
+
+                If ckbSeitennummern.Checked = True Then
+
+                    'drucken seitennummer
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+
+                End If
+
+
+                '---------------------------------------------------------
+                'Bild einfügen 
+
+                If ckbLogoUnten.Checked = True Then
+                    Dim PT As New Point
+
+                    PT.X = CInt(e.PageBounds.Width) - 140
+                    PT.Y = CInt(e.PageBounds.Height) - 135
+
+                    e.Graphics.DrawImage(PictureBox2.Image, PT)
+
+                End If
+                e.HasMorePages = False
+
+        End Select
+
+        ' Reset so the next print or preview starts at page 1. The preview runs this same handler,
+        ' so without the reset a second run would start past page 3 and stay blank.
+        If Not e.HasMorePages Then
+            iCurrPage = 0
+        End If
+
+    End Sub
+
+    'Opens print preview dialog
+    Private Sub PrinterPreview()
+        'Reset
+        iCurrPage = 0
+
+        ' The preview renders the pages through PrintDoc's PrintPage handler.
+        Dim previewDialog As New PrintPreviewDialog
+
+        With previewDialog
+
+            .Document = PrintDoc
+            .WindowState = FormWindowState.Maximized
+
+            .ShowDialog(Me)
+
+        End With
+    End Sub
+
+    'Opens print dialog
+    Private Sub PrinterDialog()
+
+        Dim printDlg As New PrintDialog
+
+        With printDlg
+
+            .Document = PrintDoc
+            ' The dialog edits PrintDoc's own settings object, so the choice made there is used by
+            ' Print.
+            .PrinterSettings = PrintDoc.PrinterSettings
+            .AllowPrintToFile = False
+
+            If .ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+                ' Syncs the combo with the dialog's printer. The index change writes the name back
+                ' to PrintDoc.
+                SelectPrinter(Me.cboStandarddrucker, _
+                CType(.PrinterSettings, Printing.PrinterSettings).PrinterName)
+
+                PrintDoc.Print()
+
+            End If
+
+        End With
+    End Sub
+
+    'Auswahl des Standarddruckers
+    Private Sub SelectPrinter(ByRef cboStandarddrucker As ComboBox, ByRef strPrinterName As String)
+        ' If no item matches the name, the current selection is kept.
+        For iIndex As Integer = 0 To cboStandarddrucker.Items.Count - 1
+            If Convert.ToString(cboStandarddrucker.Items(iIndex)) = strPrinterName Then
+                cboStandarddrucker.SelectedIndex = iIndex
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    Private Sub cboStandarddrucker_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStandarddrucker.SelectedIndexChanged
+
+        If Me.cboStandarddrucker.SelectedIndex <> -1 Then
+            ' After a selection, Text holds the selected printer name.
+            PrintDoc.PrinterSettings.PrinterName = Me.cboStandarddrucker.Text
+
+        End If
+
+        ' The label reads "Standarddrucker" only for the printer found as default at load.
+        If cboStandarddrucker.SelectedIndex = j Then
+            grbStandarddrucker.Text = "Standarddrucker"
+        Else
+            grbStandarddrucker.Text = "Drucker"
+        End If
+
+    End Sub
+
+    'Opens page setup dialog
+    Private Sub PageSetupDlg()
+
+        Dim pgSetup As New PageSetupDialog
+        With pgSetup
+
+            .PrinterSettings = PrintDoc.PrinterSettings
+            ' The dialog edits the document's default page settings directly.
+            .PageSettings = PrintDoc.DefaultPageSettings
+
+
+            If .ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+                ' Margins are reinterpreted from thousandths of an inch to hundredths of a
+                ' millimetre. For example, 1000 becomes 2540.
+                .PageSettings.Margins = PrinterUnitConvert.Convert(.PageSettings.Margins, PrinterUnit.ThousandthsOfAnInch, Printing.PrinterUnit.HundredthsOfAMillimeter)
+                SelectPrinter(Me.cboStandarddrucker, _
+                    CType(.PrinterSettings, Printing.PrinterSettings).PrinterName)
+
+            End If
+
+        End With
+    End Sub
+
+    Private Sub btnSeiteneinstellungen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiteneinstellungen.Click
+
+        PageSetupDlg()
+
+    End Sub
+
+
+    Private Sub btnDruckereinstellungen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDruckereinstellungen.Click
+
+        PrinterDialog()
+
+    End Sub
+
+    Private Sub btnDrucken_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDrucken.Click
+
+        ' Prints at once to the printer chosen in the combo, without a dialog.
+        PrintDoc.Print()
+
+    End Sub
+
+    Private Sub btnDruckvorschau_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDruckvorschau.Click
+
+        PrinterPreview()
+
+    End Sub
+
+    Private Sub btnSchliessen_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSchliessen.Click
+
+        Me.Close()
+
+    End Sub
+End Class
