@@ -69,6 +69,14 @@ Public Class frmPrint
         iCurrPage += 1
         Rec = e.MarginBounds
 
+        ' Mono's printer graphics places and sizes text in points whatever the page unit, so the
+        ' hundredths of an inch used below go through a scale of 0.72 points each. The graphics
+        ' object is shared by all pages, so the scale is set, not added.
+        If Not PrintDoc.PrintController.IsPreview AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+        End If
+
 
         ' Any page past 3 draws nothing. Page 3 always ends the job.
         Select Case iCurrPage
@@ -333,9 +341,12 @@ Public Class frmPrint
 
             If .ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-                ' Margins are reinterpreted from thousandths of an inch to hundredths of a
-                ' millimetre. For example, 1000 becomes 2540.
-                .PageSettings.Margins = PrinterUnitConvert.Convert(.PageSettings.Margins, PrinterUnit.ThousandthsOfAnInch, Printing.PrinterUnit.HundredthsOfAMillimeter)
+                ' On .NET, margins are reinterpreted from thousandths of an inch to hundredths of a
+                ' millimetre (1000 becomes 2540). Mono's dialog returns them in hundredths of an
+                ' inch already, so there they stay as set.
+                If Type.GetType("Mono.Runtime") Is Nothing Then
+                    .PageSettings.Margins = PrinterUnitConvert.Convert(.PageSettings.Margins, PrinterUnit.ThousandthsOfAnInch, Printing.PrinterUnit.HundredthsOfAMillimeter)
+                End If
                 SelectPrinter(Me.cboStandarddrucker, _
                     CType(.PrinterSettings, Printing.PrinterSettings).PrinterName)
 
