@@ -43,9 +43,9 @@ Public Class Form1Tests
         Dim form = Shown()
         Compute(form, 120)
         Dim expected = Enumerable.Range(1, 120).Aggregate(BigInteger.One, Function(p, k) p * k).ToString
-        Dim lines = form.rtbAusgabe.Lines.Where(Function(l) l <> "").ToArray()
+        Dim lines = form.rtbAusgabe.Lines
         Assert.Equal("Fakultät von 120! = ", lines(0))
-        Assert.Equal({84, 84, 31}, lines.Skip(1).Select(Function(l) l.Length))
+        Assert.Equal({84, 84, 31, 0}, lines.Skip(1).Select(Function(l) l.Length))
         Assert.Equal(expected, String.Concat(lines.Skip(1)))
         ' The mantissa is cut, not rounded: 120! = 6.6895... E+198.
         Assert.Equal("Fakultät 120! ist 199-stellig und beträgt: 6,68E+198" & vbCrLf &
