@@ -17,6 +17,8 @@ Public Class frmPrint
     ''' if no name matches.
     ''' </summary>
     Private j As Integer 'Laufvariable außerhalb der Schleife
+    ''' <summary>Mono's printing differs from .NET's in the units it draws text and margins in.</summary>
+    Private Shared ReadOnly onMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
     Private Sub frmPrint_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Dim str As String, i As Integer
@@ -72,7 +74,7 @@ Public Class frmPrint
         ' Mono's printer graphics places and sizes text in points whatever the page unit, so the
         ' hundredths of an inch used below go through a scale of 0.72 points each. The graphics
         ' object is shared by all pages, so the scale is set, not added.
-        If Not PrintDoc.PrintController.IsPreview AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+        If onMono AndAlso Not PrintDoc.PrintController.IsPreview Then
             e.Graphics.PageUnit = GraphicsUnit.Point
             e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         End If
@@ -344,7 +346,7 @@ Public Class frmPrint
                 ' On .NET, margins are reinterpreted from thousandths of an inch to hundredths of a
                 ' millimetre (1000 becomes 2540). Mono's dialog returns them in hundredths of an
                 ' inch already, so there they stay as set.
-                If Type.GetType("Mono.Runtime") Is Nothing Then
+                If Not onMono Then
                     .PageSettings.Margins = PrinterUnitConvert.Convert(.PageSettings.Margins, PrinterUnit.ThousandthsOfAnInch, Printing.PrinterUnit.HundredthsOfAMillimeter)
                 End If
                 SelectPrinter(Me.cboStandarddrucker, _
