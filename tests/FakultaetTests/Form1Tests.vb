@@ -16,17 +16,6 @@ Public Class Form1Tests
         End Function
     End Class
 
-    Private Shared Function Shown() As Fakultät.Form1
-        Dim form As New Fakultät.Form1
-        form.Show()
-        Return form
-    End Function
-
-    Private Shared Sub Compute(ByVal form As Fakultät.Form1, ByVal n As Integer)
-        form.nviZahl.Text = n.ToString
-        form.btnBerechnen.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub StartShowsTheMainWindowWithOneInTheField()
         Dim form = CType(New Start().CreateMainForm(), Fakultät.Form1)

@@ -17,11 +17,23 @@ Public MustInherit Class FormTest
             Sub()
                 Dim opened = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso Not known.Contains(f))
                 If opened IsNot Nothing Then
-                    poll.Stop()
+                    poll.Dispose()
                     handler(opened)
                 End If
             End Sub
         poll.Start()
+    End Sub
+
+    Protected Shared Function Shown() As Fakultät.Form1
+        Dim form As New Fakultät.Form1
+        form.Show()
+        Return form
+    End Function
+
+    ''' <summary>n typed into nviZahl and btnBerechnen clicked.</summary>
+    Protected Shared Sub Compute(ByVal form As Fakultät.Form1, ByVal n As Integer)
+        form.nviZahl.Text = n.ToString
+        form.btnBerechnen.PerformClick()
     End Sub
 
     ''' <summary>Clicks the button with this text on a window.</summary>

@@ -10,8 +10,7 @@ Public Class PrintTests
     Inherits FormTest
 
     Private Shared Function Main(ByVal lines As Integer) As Form1
-        Dim form As New Form1
-        form.Show()
+        Dim form = Shown()
         form.rtbAusgabe.Text = String.Join(vbLf, Enumerable.Range(1, lines).Select(Function(i) "Zeile " & i))
         Return form
     End Function
@@ -92,10 +91,8 @@ Public Class PrintTests
     Public Sub PrintWritesTheTitleDigitsAndFooterToThePdfPrinter()
         Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder), {})
-        Dim form As New Form1
-        form.Show()
-        form.nviZahl.Text = "10"
-        form.btnBerechnen.PerformClick()
+        Dim form = Shown()
+        Compute(form, 10)
         form.ToolStripButton3.PerformClick()
         OpenForm(Of frmPrint)().btnDrucken.PerformClick()
         Dim pdf As String = Nothing
