@@ -65,6 +65,7 @@ Public Class frmPrint
         Dim m_Font12 = New Font("Arial", 12, FontStyle.Underline)
         Dim m_FixedFont11 = New Font("Courier New", 12)
         Dim m_Font9 = New Font("Arial", 9)
+        Dim m_Font10 = New Font("Times New Roman", 10)
 
         Dim Rec As Rectangle
 
@@ -93,7 +94,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
 
                     'Waagerechte Linie 1 
-                    e.Graphics.DrawLine(New Pen(Color.Black), CInt(e.MarginBounds.Left), 270, CInt(e.MarginBounds.Right), 270)
+                    e.Graphics.DrawLine(Pens.Black, CInt(e.MarginBounds.Left), 270, CInt(e.MarginBounds.Right), 270)
 
                 End If
 
@@ -114,14 +115,14 @@ Public Class frmPrint
                 'Text anzeigen
 
                 'Titelanzeige
-                e.Graphics.DrawString(clsPrint.str0, m_TitleFont14, New SolidBrush(Color.Black), (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str0, m_TitleFont14).Width) * 0.5, 170)
+                e.Graphics.DrawString(clsPrint.str0, m_TitleFont14, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str0, m_TitleFont14).Width) * 0.5, 170)
 
                 ' Centered on the full page width, not the margins. For example, a page 850 wide
                 ' with text 250 wide gives x = 300.
-                e.Graphics.DrawString(clsPrint.str1, m_Font12, New SolidBrush(Color.Black), (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str1, m_Font12).Width) * 0.5, 300)
+                e.Graphics.DrawString(clsPrint.str1, m_Font12, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str1, m_Font12).Width) * 0.5, 300)
 
                 'Drucken Formel
-                e.Graphics.DrawString(clsPrint.str2, m_Font9, New SolidBrush(Color.Black), CInt(e.MarginBounds.Left) + 8, 350)
+                e.Graphics.DrawString(clsPrint.str2, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 350)
 
                 '---------------------------------------------------------
                 'Optionen
@@ -129,13 +130,13 @@ Public Class frmPrint
                 If ckbDateTime.Checked = True Then
                     'Drucken Druckdatum
 
-                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
                 End If
 
                 If ckbSeitennummern.Checked = True Then
 
                     'Drucken Seitennummer
-                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
 
                 End If
 
@@ -167,7 +168,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
                 End If
 
-                e.Graphics.DrawString(clsPrint.str3, m_Font9, New SolidBrush(Color.Black), CInt(e.MarginBounds.Left) + 8, 110)
+                e.Graphics.DrawString(clsPrint.str3, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
 
 
                 '---------------------------------------------------------
@@ -176,13 +177,13 @@ Public Class frmPrint
                 If ckbDateTime.Checked = True Then
                     'drucken druckdatum
 
-                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
                 End If
 
                 If ckbSeitennummern.Checked = True Then
 
                     'drucken seitennummer
-                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
 
                 End If
 
@@ -213,7 +214,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
                 End If
 
-                e.Graphics.DrawString(clsPrint.str4, m_Font9, New SolidBrush(Color.Black), CInt(e.MarginBounds.Left) + 8, 110)
+                e.Graphics.DrawString(clsPrint.str4, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
 
 
                 '---------------------------------------------------------
@@ -222,13 +223,13 @@ Public Class frmPrint
                 If ckbDateTime.Checked = True Then
                     'drucken druckdatum
 
-                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
                 End If
 
                 If ckbSeitennummern.Checked = True Then
 
                     'drucken seitennummer
-                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), New Font("Times New Roman", 10), New SolidBrush(Color.Black), CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
 
                 End If
 
@@ -254,6 +255,13 @@ Public Class frmPrint
         If Not e.HasMorePages Then
             iCurrPage = 0
         End If
+
+        ' The fonts are made for this page alone.
+        m_TitleFont14.Dispose()
+        m_Font12.Dispose()
+        m_FixedFont11.Dispose()
+        m_Font9.Dispose()
+        m_Font10.Dispose()
 
     End Sub
 
