@@ -272,6 +272,11 @@ Public Class frmPrint
 
         ' The preview renders the pages through PrintDoc's PrintPage handler.
         Dim previewDialog As New PrintPreviewDialog
+        ' Mono's preview keeps a controller that already shows a status dialog, so it would print
+        ' to the printer, and it leaves its own controller on the document, so later prints and
+        ' previews would go to it. It gets a plain controller, and the old one is put back after.
+        Dim printController = PrintDoc.PrintController
+        PrintDoc.PrintController = New StandardPrintController
 
         With previewDialog
 
@@ -281,6 +286,8 @@ Public Class frmPrint
             .ShowDialog(Me)
 
         End With
+        PrintDoc.PrintController = printController
+        previewDialog.Dispose()
     End Sub
 
     'Opens print dialog

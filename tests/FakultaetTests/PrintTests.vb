@@ -76,15 +76,21 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PreviewShowsTheDocument()
+    Public Sub PreviewAfterThePrinterDialogShowsTheDocumentAndLeavesPrintingToThePrinter()
         Dim form = Opened(1)
-        Dim shown As PrintDocument = Nothing
+        OnNextWindow(Sub(dialog) Press(dialog, "OK"))
+        form.btnDruckereinstellungen.PerformClick()
+        Dim shown As PrintDocument = Nothing, previewed As Boolean
         OnNextWindow(Sub(dialog)
                          shown = CType(dialog, PrintPreviewDialog).Document
+                         dialog.Refresh()
+                         previewed = shown.PrintController.IsPreview
                          dialog.Close()
                      End Sub)
         form.btnDruckvorschau.PerformClick()
         Assert.Same(PrintDocOf(form), shown)
+        Assert.True(previewed)
+        Assert.False(shown.PrintController.IsPreview)
     End Sub
 
     <Fact>
