@@ -50,25 +50,25 @@ Public Class Form1
     '
     Function TextMult(ByVal m As Long, ByVal Zeile As String) As String
         Const EINS As Long = 1
-        Dim ABC, ABCp As Long
+        Dim Stelle, Produkt As Long
         Dim Ziffer As Long
-        Dim vc As Long = 0 'loescht den Übertrag vc
-        ABC = Len(Zeile)
+        Dim Uebertrag As Long = 0 'loescht den Übertrag
+        Stelle = Len(Zeile)
         Do
             'Multiplikation
-            ABCp = m * CInt(Mid(Zeile, ABC, 1)) + vc
-            ' Last digit of ABCp via floating point; CLng rounds away the error, e.g. 27 gives 10
+            Produkt = m * CInt(Mid(Zeile, Stelle, 1)) + Uebertrag
+            ' Last digit of Produkt via floating point; CLng rounds away the error, e.g. 27 gives 10
             ' * 0.7 = 7.
-            Ziffer = CLng(10 * (ABCp / 10 - Fix(ABCp / 10)))
-            Mid(Zeile, ABC, 1) = CStr(Ziffer)
-            ' Exact, because ABCp - Ziffer is a multiple of 10.
-            vc = CLng(Int(ABCp - Ziffer) / 10)
-            ABC = ABC - EINS
+            Ziffer = CLng(10 * (Produkt / 10 - Fix(Produkt / 10)))
+            Mid(Zeile, Stelle, 1) = CStr(Ziffer)
+            ' Exact, because Produkt - Ziffer is a multiple of 10.
+            Uebertrag = CLng((Produkt - Ziffer) / 10)
+            Stelle = Stelle - EINS
             ' The remaining carry can have several digits (m up to 3000) and is prepended whole.
-            If vc <> 0 And ABC = 0 Then
-                Zeile = CStr(vc) & Zeile
+            If Uebertrag <> 0 And Stelle = 0 Then
+                Zeile = CStr(Uebertrag) & Zeile
             End If
-        Loop Until ABC = 0
+        Loop Until Stelle = 0
         TextMult = Zeile
         ' Stays in range because Berechnen sets Maximum to n before the recursion and m never
         ' exceeds n.
