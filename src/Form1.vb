@@ -81,8 +81,6 @@ Public Class Form1
     Private Sub Berechnen()
         Const EINS As Long = 1
 
-        ' Deklaration des Druck-Timers
-        Dim Timer_Print As New Timer
         ' Löschen von rtbAusgabe
         rtbAusgabe.Text = Nothing
         ' Zuweisung des Multiplikators
@@ -146,7 +144,7 @@ Public Class Form1
         Me.rtbAusgabe.Text = Me.rtbAusgabe.Text
         ' Zeitmessung
         lblSekunden.Text = _
-            Format(((Environment.TickCount - timeAlt) / (1000)), "#0.00") + " s"
+            Format((Environment.TickCount - timeAlt) / 1000, "#0.00") + " s"
 
     End Sub
 
