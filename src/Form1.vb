@@ -172,16 +172,15 @@ Public Class Form1
     'dient zur Übergabe der Steuerung an das Druckformular frmPrint
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         'Zunächst werden die Seitenkennzeichner zurückgesetzt.
-        str2 = Nothing
-        str3 = Nothing
-        str4 = Nothing
+        strSeite1 = Nothing
+        strSeite2 = Nothing
+        strSeite3 = Nothing
         nextPage2 = False
         nextPage3 = False
         'Übergabe des Dateinamens
-        str0 = "Fakultät!"
+        strTitel = "Fakultät!"
 
-        Dim zusTxt As String = "Berechnungsergebnis:"
-        str1 = zusTxt
+        strZusatztext = "Berechnungsergebnis:"
         ' Aufteilung des TextFeldes auf drei print-Formulare
         Dim ZN As Integer
 
@@ -189,20 +188,20 @@ Public Class Form1
 
         For ZN = 0 To Me.rtbAusgabe.Lines.Length - 1
             If ZN < 45 Then
-                str2 = str2 + Me.rtbAusgabe.Lines(ZN) + vbCrLf
+                strSeite1 = strSeite1 + Me.rtbAusgabe.Lines(ZN) + vbCrLf
             End If
             If ZN >= 45 And ZN < 105 Then
-                str3 = str3 + Me.rtbAusgabe.Lines(ZN) + vbCrLf
+                strSeite2 = strSeite2 + Me.rtbAusgabe.Lines(ZN) + vbCrLf
                 nextPage2 = True
             End If
             If ZN >= 105 Then
-                str4 = str4 + Me.rtbAusgabe.Lines(ZN) + vbCrLf
+                strSeite3 = strSeite3 + Me.rtbAusgabe.Lines(ZN) + vbCrLf
                 nextPage3 = True
             End If
         Next ZN
         ' An empty rtbAusgabe (nothing computed, or cleared on entering nviZahl) opens no print
         ' form.
-        If str2 <> Nothing Then
+        If strSeite1 <> Nothing Then
             Print = New frmPrint
             Print.Show()
         Else

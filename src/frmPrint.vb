@@ -115,14 +115,14 @@ Public Class frmPrint
                 'Text anzeigen
 
                 'Titelanzeige
-                e.Graphics.DrawString(clsPrint.str0, m_TitleFont14, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str0, m_TitleFont14).Width) * 0.5, 170)
+                e.Graphics.DrawString(clsPrint.strTitel, m_TitleFont14, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.strTitel, m_TitleFont14).Width) * 0.5, 170)
 
                 ' Centered on the full page width, not the margins. For example, a page 850 wide
                 ' with text 250 wide gives x = 300.
-                e.Graphics.DrawString(clsPrint.str1, m_Font12, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.str1, m_Font12).Width) * 0.5, 300)
+                e.Graphics.DrawString(clsPrint.strZusatztext, m_Font12, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.strZusatztext, m_Font12).Width) * 0.5, 300)
 
                 'Drucken Formel
-                e.Graphics.DrawString(clsPrint.str2, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 350)
+                e.Graphics.DrawString(clsPrint.strSeite1, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 350)
 
                 '---------------------------------------------------------
                 'Optionen
@@ -168,7 +168,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
                 End If
 
-                e.Graphics.DrawString(clsPrint.str3, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
+                e.Graphics.DrawString(clsPrint.strSeite2, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
 
 
                 '---------------------------------------------------------
@@ -214,7 +214,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
                 End If
 
-                e.Graphics.DrawString(clsPrint.str4, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
+                e.Graphics.DrawString(clsPrint.strSeite3, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
 
 
                 '---------------------------------------------------------
