@@ -16,7 +16,7 @@ Public Class frmPrint
     ''' Index of the printer that PrintDoc reported at load, which is the system default. It stays 0
     ''' if no name matches.
     ''' </summary>
-    Private j As Integer 'Laufvariable außerhalb der Schleife
+    Private iStandarddrucker As Integer 'Laufvariable außerhalb der Schleife
     ''' <summary>Mono's printing differs from .NET's in the units it draws text and margins in.</summary>
     Private Shared ReadOnly onMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
@@ -31,7 +31,7 @@ Public Class frmPrint
 
             ' The combo starts empty, so i is the index of the item just added.
             If CStr(cboStandarddrucker.Items(i)) = PrintDoc.PrinterSettings.PrinterName Then
-                j = i
+                iStandarddrucker = i
             End If
 
             i = i + 1
@@ -40,8 +40,8 @@ Public Class frmPrint
 
         If cboStandarddrucker.Items.Count > 0 Then
             ' This fires SelectedIndexChanged, which sets PrintDoc's printer and the group label,
-            ' so j must already be set here.
-            cboStandarddrucker.SelectedIndex = j
+            ' so iStandarddrucker must already be set here.
+            cboStandarddrucker.SelectedIndex = iStandarddrucker
         Else
             MessageBox.Show("Es ist kein Drucker installiert!", "Abbruch", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' Execution continues past Close through the remaining lines of Load.
@@ -61,9 +61,8 @@ Public Class frmPrint
 
     'Prints the documents
     Private Sub PrintDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
-        Dim m_TitleFont14 = New Font("Arial", 22, FontStyle.Bold Or FontStyle.Bold)
+        Dim m_TitleFont22 = New Font("Arial", 22, FontStyle.Bold)
         Dim m_Font12 = New Font("Arial", 12, FontStyle.Underline)
-        Dim m_FixedFont11 = New Font("Courier New", 12)
         Dim m_Font9 = New Font("Arial", 9)
         Dim m_Font10 = New Font("Times New Roman", 10)
 
@@ -94,7 +93,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
 
                     'Waagerechte Linie 1 
-                    e.Graphics.DrawLine(Pens.Black, CInt(e.MarginBounds.Left), 270, CInt(e.MarginBounds.Right), 270)
+                    e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, 270, e.MarginBounds.Right, 270)
 
                 End If
 
@@ -115,14 +114,14 @@ Public Class frmPrint
                 'Text anzeigen
 
                 'Titelanzeige
-                e.Graphics.DrawString(clsPrint.strTitel, m_TitleFont14, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.strTitel, m_TitleFont14).Width) * 0.5, 170)
+                e.Graphics.DrawString(clsPrint.strTitel, m_TitleFont22, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.strTitel, m_TitleFont22).Width) * 0.5, 170)
 
                 ' Centered on the full page width, not the margins. For example, a page 850 wide
                 ' with text 250 wide gives x = 300.
                 e.Graphics.DrawString(clsPrint.strZusatztext, m_Font12, Brushes.Black, (e.PageBounds.Width - e.Graphics.MeasureString(clsPrint.strZusatztext, m_Font12).Width) * 0.5, 300)
 
                 'Drucken Formel
-                e.Graphics.DrawString(clsPrint.strSeite1, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 350)
+                e.Graphics.DrawString(clsPrint.strSeite1, m_Font9, Brushes.Black, e.MarginBounds.Left + 8, 350)
 
                 '---------------------------------------------------------
                 'Optionen
@@ -130,13 +129,13 @@ Public Class frmPrint
                 If ckbDateTime.Checked = True Then
                     'Drucken Druckdatum
 
-                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Bottom + 10)
                 End If
 
                 If ckbSeitennummern.Checked = True Then
 
                     'Drucken Seitennummer
-                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, e.MarginBounds.Right - 40, e.MarginBounds.Bottom + 10)
 
                 End If
 
@@ -148,8 +147,8 @@ Public Class frmPrint
                     Dim PT2 As New Point
 
                     ' Offsets are measured from the page edges, not the margins.
-                    PT2.X = CInt(e.PageBounds.Width) - 140
-                    PT2.Y = CInt(e.PageBounds.Height) - 135
+                    PT2.X = e.PageBounds.Width - 140
+                    PT2.Y = e.PageBounds.Height - 135
 
                     e.Graphics.DrawImage(PictureBox2.Image, PT2)
 
@@ -168,7 +167,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
                 End If
 
-                e.Graphics.DrawString(clsPrint.strSeite2, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
+                e.Graphics.DrawString(clsPrint.strSeite2, m_Font9, Brushes.Black, e.MarginBounds.Left + 8, 110)
 
 
                 '---------------------------------------------------------
@@ -177,13 +176,13 @@ Public Class frmPrint
                 If ckbDateTime.Checked = True Then
                     'drucken druckdatum
 
-                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Bottom + 10)
                 End If
 
                 If ckbSeitennummern.Checked = True Then
 
                     'drucken seitennummer
-                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, e.MarginBounds.Right - 40, e.MarginBounds.Bottom + 10)
 
                 End If
 
@@ -195,8 +194,8 @@ Public Class frmPrint
                     Dim PT As New Point
 
                     ' Page 2 places the logo 150 from both page edges.
-                    PT.X = CInt(e.PageBounds.Width) - 150
-                    PT.Y = CInt(e.PageBounds.Height) - 150
+                    PT.X = e.PageBounds.Width - 150
+                    PT.Y = e.PageBounds.Height - 150
 
                     e.Graphics.DrawImage(PictureBox2.Image, PT)
 
@@ -214,7 +213,7 @@ Public Class frmPrint
                     e.Graphics.DrawRectangle(Pens.Black, Rec)
                 End If
 
-                e.Graphics.DrawString(clsPrint.strSeite3, m_Font9, Brushes.Black, CInt(e.MarginBounds.Left) + 8, 110)
+                e.Graphics.DrawString(clsPrint.strSeite3, m_Font9, Brushes.Black, e.MarginBounds.Left + 8, 110)
 
 
                 '---------------------------------------------------------
@@ -223,13 +222,13 @@ Public Class frmPrint
                 If ckbDateTime.Checked = True Then
                     'drucken druckdatum
 
-                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, CInt(e.MarginBounds.Left), CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Druckdatum/-zeit: " & Now.ToString, m_Font10, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Bottom + 10)
                 End If
 
                 If ckbSeitennummern.Checked = True Then
 
                     'drucken seitennummer
-                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, CInt(e.MarginBounds.Right) - 40, CInt(e.MarginBounds.Bottom) + 10)
+                    e.Graphics.DrawString("Seite " & iCurrPage.ToString(), m_Font10, Brushes.Black, e.MarginBounds.Right - 40, e.MarginBounds.Bottom + 10)
 
                 End If
 
@@ -240,8 +239,8 @@ Public Class frmPrint
                 If ckbLogoUnten.Checked = True Then
                     Dim PT As New Point
 
-                    PT.X = CInt(e.PageBounds.Width) - 140
-                    PT.Y = CInt(e.PageBounds.Height) - 135
+                    PT.X = e.PageBounds.Width - 140
+                    PT.Y = e.PageBounds.Height - 135
 
                     e.Graphics.DrawImage(PictureBox2.Image, PT)
 
@@ -257,9 +256,8 @@ Public Class frmPrint
         End If
 
         ' The fonts are made for this page alone.
-        m_TitleFont14.Dispose()
+        m_TitleFont22.Dispose()
         m_Font12.Dispose()
-        m_FixedFont11.Dispose()
         m_Font9.Dispose()
         m_Font10.Dispose()
 
@@ -308,7 +306,7 @@ Public Class frmPrint
                 ' Syncs the combo with the dialog's printer. The index change writes the name back
                 ' to PrintDoc.
                 SelectPrinter(Me.cboStandarddrucker, _
-                CType(.PrinterSettings, Printing.PrinterSettings).PrinterName)
+                .PrinterSettings.PrinterName)
 
                 PrintDoc.Print()
 
@@ -337,7 +335,7 @@ Public Class frmPrint
         End If
 
         ' The label reads "Standarddrucker" only for the printer found as default at load.
-        If cboStandarddrucker.SelectedIndex = j Then
+        If cboStandarddrucker.SelectedIndex = iStandarddrucker Then
             grbStandarddrucker.Text = "Standarddrucker"
         Else
             grbStandarddrucker.Text = "Drucker"
@@ -365,7 +363,7 @@ Public Class frmPrint
                     .PageSettings.Margins = PrinterUnitConvert.Convert(.PageSettings.Margins, PrinterUnit.ThousandthsOfAnInch, Printing.PrinterUnit.HundredthsOfAMillimeter)
                 End If
                 SelectPrinter(Me.cboStandarddrucker, _
-                    CType(.PrinterSettings, Printing.PrinterSettings).PrinterName)
+                    .PrinterSettings.PrinterName)
 
             End If
 
